@@ -45,4 +45,15 @@ Namespace My
         End Property
     End Class
 
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(), _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()> _
+    Friend Module MySettingsProperty
+
+        Friend ReadOnly Property Settings() As Global.TestGeneric.My.MySettings
+            Get
+                Return Global.TestGeneric.My.MySettings.Default
+            End Get
+        End Property
+    End Module
+
 End Namespace
