@@ -23,12 +23,14 @@ Public Class Form1Tests
         Return form.Controls(name).Text
     End Function
 
-    <Fact>
-    Public Sub AddListPickUp()
-        Click("btnAdd")
-        Click("btnList")
+    <Theory>
+    <InlineData("btnAdd", "btnList", "btnPickUp")>
+    <InlineData("btnAddG", "btnListG", "btnPickUpG")>
+    Public Sub AddListPickUp(ByVal add As String, ByVal list As String, ByVal pickUp As String)
+        Click(add)
+        Click(list)
         Assert.Equal(New Object() {10, 11, 12}, Listed())
-        Click("btnPickUp")
+        Click(pickUp)
         Assert.Equal("11", Shown("lblKazu"))
     End Sub
 
@@ -38,15 +40,6 @@ Public Class Form1Tests
         Click("btnAdd")
         Click("btnAdd")
         Assert.Throws(Of InvalidCastException)(Sub() Click("btnPickUpS"))
-    End Sub
-
-    <Fact>
-    Public Sub AddGListGPickUpG()
-        Click("btnAddG")
-        Click("btnListG")
-        Assert.Equal(New Object() {10, 11, 12}, Listed())
-        Click("btnPickUpG")
-        Assert.Equal("11", Shown("lblKazu"))
     End Sub
 
     <Theory>
