@@ -73,7 +73,7 @@ Public Class Form1
         Dim intFive As Integer
 
         'Genericコレクションから値の取り出し
-        intFive = CInt(mcolGeneric.Item(1))
+        intFive = mcolGeneric.Item(1)
 
         Me.lblKazu.Text = intFive.ToString()
     End Sub
