@@ -32,14 +32,14 @@ Public Class Form1
     End Sub
 
     Private Sub btnPickUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPickUp.Click
-        Dim intFive As Integer
+        Dim intKazu As Integer
 
         'ArrayListから値の取り出し
-        intFive = DirectCast(mcolAlist.Item(1), Integer)
+        intKazu = DirectCast(mcolAlist.Item(1), Integer)
 
         ' Item(1) is the second element, so after one Add click this shows 11; with fewer than two
         ' items the read throws.
-        Me.lblKazu.Text = intFive.ToString()
+        Me.lblKazu.Text = intKazu.ToString()
     End Sub
 
     Private Sub btnPickUpS_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPickUpS.Click
@@ -70,12 +70,12 @@ Public Class Form1
     End Sub
 
     Private Sub btnPickUpG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPickUpG.Click
-        Dim intFive As Integer
+        Dim intKazu As Integer
 
         'Genericコレクションから値の取り出し
-        intFive = mcolGeneric.Item(1)
+        intKazu = mcolGeneric.Item(1)
 
-        Me.lblKazu.Text = intFive.ToString()
+        Me.lblKazu.Text = intKazu.ToString()
     End Sub
 
     Private Sub btnNonGeneA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNonGeneA.Click
